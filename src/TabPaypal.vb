@@ -180,8 +180,7 @@ Public Class TabPaypal
     i = csdisp.IndexOf("(")
     If i >= 0 Then
       ' Takes the three characters after "(", so "Euro (EUR)" gives "EUR".
-      csdisp = csdisp.Substring(i + 1, 3)
-      m_paypal.m_currencystr = csdisp
+      m_paypal.m_currencystr = csdisp.Substring(i + 1, 3)
     Else
       ' Items without a code in parentheses fall back to EUR.
       m_paypal.m_currencystr = "EUR"
